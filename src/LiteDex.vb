@@ -128,7 +128,7 @@ Public Class LiteDex
             End While
         End Using
 
-        For z = 0 To attacks.GetLength(0) - 2
+        For z = 0 To attacks.GetLength(0) - 1
             If attacks(z, 0) <> "" Then
                 printStr = attacks(z, 0) & " - " & attacks(z, 1) & " (" & attacks(z, 2) & ")"
                 lstAttacks.Items.Add(printStr)

@@ -8,8 +8,11 @@ Public Class Evolutions
         ' Resetting lets the form shrink for a shorter chain.
         rightMost = 0
         bottomMost = 0
-        ' This also removes the designer's lblT, which lbl2 replaces.
-        Controls.Clear()
+        ' Disposing a control removes it and frees its window, which Controls.Clear would leave
+        ' behind. This also removes the designer's lblT, which lbl2 replaces.
+        Do While Controls.Count > 0
+            Controls(0).Dispose()
+        Loop
         Me.Text = SearchTrans.pkmnName & "'s evolution path(s)"
         Dim lbl2 As New Label
         Controls.Add(lbl2)
@@ -96,8 +99,8 @@ Public Class Evolutions
             Dim tempSpace As Integer
             ' Breaks the text at the first space past a third of what remains. For example, "Trade
             ' holding item--->" has 22 characters, so the search starts at 7 and becomes "Trade
-            ' holding" then "item--->".
-            Do Until tempEvo.Length <= 17
+            ' holding" then "item--->". Text with no space left stays on one line.
+            Do Until tempEvo.Length <= 17 OrElse Not tempEvo.Contains(" ")
                 Dim tempStart As Integer = CInt(tempEvo.Length / 3)
                 tempSpace = tempEvo.IndexOf(" ", tempStart)
                 Do While tempSpace = -1

@@ -22,7 +22,7 @@ Public Class LiteDex
                         x += 1
                     Next
                 Catch ex As MalformedLineException
-                    MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                 End Try
                 ' The row advances even when a line is skipped, so row index stays equal to line
                 ' index and the skipped row stays empty.
@@ -32,9 +32,9 @@ Public Class LiteDex
         End Using
 #End Region
 
-        ' All 500 rows are added, empty ones too, so the picker index always equals the row index
-        ' the other handlers use.
-        For i = 0 To pokemon.GetLength(0) - 1
+        ' One row is added for each line read, skipped ones too, so the picker index always equals
+        ' the row index the other handlers use, and the empty rows past the file are not listed.
+        For i = 0 To y - 1
             cmbPkmnList.Items.Add(pokemon(i, 0) & " - " & pokemon(i, 1))
         Next
     End Sub
@@ -119,7 +119,7 @@ Public Class LiteDex
                         y += 1
                     Next
                 Catch ex As MalformedLineException
-                    MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                 End Try
                 ' The row advances even when a line is skipped. The file may hold at most 31 lines
                 ' of up to 4 fields.

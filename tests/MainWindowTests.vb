@@ -26,6 +26,8 @@ Public Class MainWindowTests
     Sub FirstShowFillsPickerFromDataFile()
         Assert.Equal("1 - Alpha", main.cmbPkmnList.Items(0))
         Assert.Equal("5 - Epsilon", main.cmbPkmnList.Items(4))
+        ' The empty rows past the file's five lines are not offered.
+        Assert.Equal(5, main.cmbPkmnList.Items.Count)
     End Sub
 
     <Fact>
@@ -78,6 +80,10 @@ Public Class MainWindowTests
         Dim texts = evo.Controls.OfType(Of Label)().Select(Function(l) l.Text).ToList()
         Assert.Subset(New HashSet(Of String)(texts), New HashSet(Of String)(
             {"Alpha", "Beta", "Gamma", "Delta", "Level 16 --->", "Trade holding" & vbCrLf & "item--->", "Level 40 --->"}))
+
+        ' A condition with no space stays on one line.
+        main.cmbPkmnList.SelectedIndex = 1
+        Assert.Contains("Holdingdeepseascale--->", evo.Controls.OfType(Of Label)().Select(Function(l) l.Text))
 
         main.cmbPkmnList.SelectedIndex = 4
         Assert.Contains("This Pokemon does not evolve.", evo.Controls.OfType(Of Label)().Select(Function(l) l.Text))

@@ -158,7 +158,6 @@ Public Class LiteDex
         If cmbPkmnList.SelectedIndex = -1 Then Exit Sub
 
         If Evolutions.Visible = False Then
-            Dim Evolutions2 As New Evolutions()
             Evolutions.Show()
             ' Right is the main form's right edge, so the evolution window opens beside it.
             Evolutions.Left = Right

@@ -107,7 +107,7 @@ Public Class Evolutions
                     tempStart = CInt(tempStart / 3)
                     tempSpace = tempEvo.IndexOf(" ", tempStart)
                 Loop
-                tempEvoR = tempEvoR & Trim(tempEvo.Substring(0, tempSpace)) & Chr(13) & Chr(10)
+                tempEvoR = tempEvoR & Trim(tempEvo.Substring(0, tempSpace)) & vbCrLf
                 tempEvo = Trim(tempEvo.Substring(tempSpace, tempEvo.Length - tempSpace))
             Loop
             lblEvo.Text = tempEvoR & tempEvo
